@@ -571,11 +571,11 @@ Public Class Codes
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                 sum = sum + 1
                             End If
 
@@ -598,11 +598,11 @@ Public Class Codes
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                 sum = sum + 1
                             End If
 

@@ -99,6 +99,20 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub Search2NamesTheNatureOfEachShinyRowsOwnValue()
+        ' 0xFFFF Xor 0xBDE1 (48609) Xor 0x421E, frame 1's lower half, is 0. The box stays on さみしがり.
+        Dim f = NewForm()
+        f.FrameEnd2.Text = "5"
+        f.TID1.Text = "48609"
+        f.Shiny.Checked = True
+        Dim shiny = "1F" & vbTab & "生成判定値:7" & vbTab & "性格値:0xFFFF421E" & vbTab & "性格:せっかち" & vbTab & "特性:1" & vbTab & "性別値:30" & vbTab & "★"
+        Assert.Equal({shiny}, Search(f.Search2, "result2.txt"))
+
+        f.Shiny.Checked = False
+        Assert.Equal({shiny, "5F" & vbTab & "生成判定値:4" & vbTab & "性格値下位16bit:0xC49E" & vbTab & "特性:1" & vbTab & "性別値:158"}, Search(f.Search2, "result2.txt"))
+    End Sub
+
+    <Fact>
     Public Sub Search3WritesOneBlockACandidate()
         Dim f = NewForm()
         f.Sametime.Checked = True
