@@ -425,7 +425,7 @@ Public Class Codes
         Dim fr As Integer
 
         '1F~30000F表示の場合の検索上限という意味不明なエラーが出る不具合解消のため変更(3000で検索が止まってたっぽい)
-        Dim objWriter As New System.IO.StreamWriter("result1.txt")
+        Using objWriter As New System.IO.StreamWriter("result1.txt")
 
         g = CDec(Form1.FrameSta1.Text)
         f = CDec(Form1.FrameEnd1.Text)
@@ -507,7 +507,7 @@ Public Class Codes
 
         ' The writer must be closed before Process.Start, or the viewer may open an incomplete or
         ' locked file.
-        objWriter.Dispose()
+        End Using
 
         Form1.Text = "RS Egg Calculator"
 
@@ -523,7 +523,7 @@ Public Class Codes
         Dim G As Integer
         Dim fr As Integer
         Dim sum, UID, ID As Integer
-        Dim objWriter As New System.IO.StreamWriter("result2.txt")
+        Using objWriter As New System.IO.StreamWriter("result2.txt")
 
 
         s = CDec(Form1.FrameSta2.Text)
@@ -639,7 +639,7 @@ Public Class Codes
 
         Next k
 
-        objWriter.Dispose()
+        End Using
 
 
         Form1.Text = "RS Egg Calculator"
@@ -753,7 +753,7 @@ Public Class Codes
         Dim fr, fr2 As Integer
 
         '1F~30000F表示の場合の検索上限という意味不明なエラーが出る不具合解消のため変更(3000で検索が止まってたっぽい)
-        Dim objWriter As New System.IO.StreamWriter("result3.txt")
+        Using objWriter As New System.IO.StreamWriter("result3.txt")
 
         g = CDec(Form1.FrameSta1.Text)
         f = CDec(Form1.FrameEnd1.Text)
@@ -995,7 +995,7 @@ Public Class Codes
 
         Next k
 
-        objWriter.Close()
+        End Using
 
         Form1.Text = "RS Egg Calculator"
 
