@@ -518,7 +518,7 @@ Public Class Codes
     ''' <summary>
     ''' Scans frames FrameSta2..FrameEnd2 for produced eggs and writes them to result2.txt.
     ''' </summary>
-    Sub search2_click()
+    Sub Search2_Click()
         Dim k, e, s As Integer
         Dim G As Integer
         Dim fr As Integer

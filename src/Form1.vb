@@ -15,9 +15,7 @@ Public Class Form1
   End Sub
 
   Private Sub Search2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Search2.Click
-    ' The lowercase name still binds to the same member, because Visual Basic names are
-    ' case-insensitive.
-    Codes.search2_click()
+    Codes.Search2_Click()
   End Sub
 
   ''' <summary>
