@@ -168,8 +168,7 @@ Public Class Codes
         ' draws. Changing any count shifts everything after it. rnd is ByVal, so the caller's
         ' state does not move.
         randomize2(rnd, 2)
-        ' Callers receive this through the argument they name UID and use it as the upper 16 bits
-        ' of the personality value.
+        ' Callers use it as the upper 16 bits of the personality value.
         HID = GetH16bit(rnd)
 
         randomize2(rnd, 2)
@@ -434,10 +433,10 @@ Public Class Codes
 
         k = 0
 
-        UID = 0
+        HID = 0
 
         ' The LID box is the lower half in hex. It is used only for the nature and shiny output.
-        HID = CDec("&H" + Form1.LID.Text)
+        UID = CDec("&H" + Form1.LID.Text)
 
         i2 = 0
         H = 0
@@ -467,7 +466,7 @@ Public Class Codes
 
             randomize(fr)
             ' GetEggData does not advance fr, so consecutive frames are one step apart.
-            GetEggData(fr, UID, H, A, B, C, D, S, sep)
+            GetEggData(fr, HID, H, A, B, C, D, S, sep)
 
             ' The range test runs after inheritance, so it filters the inherited values.
             If IfEVs(H, A, B, C, D, S) = True Then
@@ -477,29 +476,29 @@ Public Class Codes
                         ' With Shiny2 checked only shiny results are written. Otherwise all are
                         ' written, and shiny ones end with ★.
                         If Form1.Shiny2.Checked = True Then
-                            If GetIfShiny(CDec(Form1.TID3.Text), CDec(Form1.TID4.Text), UID, HID) = True Then
+                            If GetIfShiny(CDec(Form1.TID3.Text), CDec(Form1.TID4.Text), HID, UID) = True Then
                                 i2 = i2 + 1
-                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(UID * 65536L + HID).ToString + vbTab + "性格:" + NatureName(UID, HID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
                             End If
                         Else
-                            If GetIfShiny(CDec(Form1.TID3.Text), CDec(Form1.TID4.Text), UID, HID) = True Then
+                            If GetIfShiny(CDec(Form1.TID3.Text), CDec(Form1.TID4.Text), HID, UID) = True Then
                                 i2 = i2 + 1
-                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(UID * 65536L + HID).ToString + vbTab + "性格:" + NatureName(UID, HID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
                             Else
                                 i2 = i2 + 1
-                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(UID * 65536L + HID).ToString + vbTab + "性格:" + NatureName(UID, HID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
+                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
                             End If
                         End If
                     Else
                         ' Without Nature2 only the upper half is known, so nature and shininess
                         ' are not computed.
                         i2 = i2 + 1
-                        objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(UID).ToString + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
+                        objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(HID).ToString + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
 
                     End If
                 Else
                     i2 = i2 + 1
-                    objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(UID).ToString + vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
+                    objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(HID).ToString + vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
                 End If
 
             End If
@@ -522,7 +521,7 @@ Public Class Codes
         Dim k, e, s As Integer
         Dim G As Integer
         Dim fr As Integer
-        Dim sum, UID, ID As Integer
+        Dim sum, UID, HID As Integer
         Using objWriter As New System.IO.StreamWriter("result2.txt")
 
 
@@ -536,8 +535,8 @@ Public Class Codes
         sum = 0
 
         randomize2(fr, s)
-        ' Here the HID box is the upper half in hex, so the personality value is ID * 65536 + UID.
-        ID = CDec("&H" + Form1.HID.Text)
+        ' Here the HID box is the upper half in hex, so the personality value is HID * 65536 + UID.
+        HID = CDec("&H" + Form1.HID.Text)
 
         For k = s To e
             System.Windows.Forms.Application.DoEvents()
@@ -551,72 +550,72 @@ Public Class Codes
                 ' without the ★.
                 If Form1.Shiny.Checked = True Then
 
-                    If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), ID, UID) = True Then
+                    If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), HID, UID) = True Then
                         If Form1.Nature.Checked = True Then
-                            If Form1.AimNature.Text = NatureName(ID, UID) Then
+                            If Form1.AimNature.Text = NatureName(HID, UID) Then
                                 If Form1.AimTokusei.Checked = True Then
                                     ' The text is converted to a number for this comparison, so
                                     ' "1" or "2" matches (UID And 1) + 1. Non-numeric text throws.
                                     If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                         ' The gender value is the low 8 bits of the lower half;
                                         ' the ability is its low bit plus one.
-                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                         sum = sum + 1
                                     End If
                                 Else
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             End If
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                 sum = sum + 1
                             End If
 
                         End If
                     End If
                 Else
-                    If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), ID, UID) = True Then
+                    If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), HID, UID) = True Then
                         If Form1.Nature.Checked = True Then
-                            If Form1.AimNature.Text = NatureName(ID, UID) Then
+                            If Form1.AimNature.Text = NatureName(HID, UID) Then
                                 If Form1.AimTokusei.Checked = True Then
                                     If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                         sum = sum + 1
                                     End If
                                 Else
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             End If
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(ID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                 sum = sum + 1
                             End If
 
                         End If
                     Else
                         If Form1.Nature.Checked = True Then
-                            If Form1.AimNature.Text = NatureName(ID, UID) Then
+                            If Form1.AimNature.Text = NatureName(HID, UID) Then
                                 If Form1.AimTokusei.Checked = True Then
                                     If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
+                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
                                         sum = sum + 1
                                     End If
                                 Else
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(ID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
                                     sum = sum + 1
                                 End If
                             End If
@@ -793,7 +792,7 @@ Public Class Codes
             Form1.Text = "計算中:" + Int(((k - g) * 100 / (f - g))).ToString() + "%(候補:" + i2.ToString + ")"
 
             randomize(fr)
-            GetEggData(fr, UID, H, A, B, C, D, S, sep)
+            GetEggData(fr, HID, H, A, B, C, D, S, sep)
 
             ' The inner state is reset to 1440 and restepped for every outer match, because the
             ' inner loop consumes it.
@@ -811,24 +810,24 @@ Public Class Codes
 
                     randomize(fr2)
 
-                    ' Here UID is the upper half from the stat frame and HID the lower half from
-                    ' the egg frame, unlike the naming in search2_click.
-                    If IfEgg(fr2, gen, HID) = True Then
+                    ' HID is the upper half from the stat frame and UID the lower half from the
+                    ' egg frame.
+                    If IfEgg(fr2, gen, UID) = True Then
                         If Form1.Shiny.Checked = True Then
-                            If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), UID, HID) = True Then
+                            If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), HID, UID) = True Then
                                 If Form1.Nature.Checked = True Then
-                                    If Form1.AimNature.Text = NatureName(UID, HID) Then
+                                    If Form1.AimNature.Text = NatureName(HID, UID) Then
                                         If Form1.AimTokusei.Checked = True Then
-                                            If Form1.Tokusei.Text = (HID And 1) + 1 Then
+                                            If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                                 i2 = i2 + 1
                                                 objWriter.WriteLine("候補" + i2.ToString())
                                                 objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                                 objWriter.WriteLine("遺伝 : " + sep)
                                                 objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                                objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
+                                                objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
                                                 objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                                 objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
-                                                objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                                objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                                 objWriter.WriteLine()
                                             End If
                                         Else
@@ -837,25 +836,25 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
                                             objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
-                                            objWriter.WriteLine("特性 : " + ((HID And 1) + 1).ToString)
-                                            objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                            objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
+                                            objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                             objWriter.WriteLine()
                                         End If
                                     End If
                                 Else
                                     If Form1.AimTokusei.Checked = True Then
-                                        If Form1.Tokusei.Text = (HID And 1) + 1 Then
+                                        If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                             i2 = i2 + 1
                                             objWriter.WriteLine("候補" + i2.ToString())
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
-                                            objWriter.WriteLine("性格 : " + NatureName(UID, HID))
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                             objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
-                                            objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                            objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                             objWriter.WriteLine()
                                         End If
                                     Else
@@ -864,30 +863,30 @@ Public Class Codes
                                         objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                         objWriter.WriteLine("遺伝 : " + sep)
                                         objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                        objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
-                                        objWriter.WriteLine("性格 : " + NatureName(UID, HID))
-                                        objWriter.WriteLine("特性 : " + ((HID And 1) + 1).ToString)
-                                        objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                        objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                        objWriter.WriteLine("性格 : " + NatureName(HID, UID))
+                                        objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
+                                        objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                         objWriter.WriteLine()
 
                                     End If
                                 End If
                             End If
                         Else
-                            If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), UID, HID) = True Then
+                            If GetIfShiny(CDec(Form1.TID1.Text), CDec(Form1.TID2.Text), HID, UID) = True Then
                                 If Form1.Nature.Checked = True Then
-                                    If Form1.AimNature.Text = NatureName(UID, HID) Then
+                                    If Form1.AimNature.Text = NatureName(HID, UID) Then
                                         If Form1.AimTokusei.Checked = True Then
-                                            If Form1.Tokusei.Text = (HID And 1) + 1 Then
+                                            If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                                 i2 = i2 + 1
                                                 objWriter.WriteLine("候補" + i2.ToString())
                                                 objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                                 objWriter.WriteLine("遺伝 : " + sep)
                                                 objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                                objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
+                                                objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
                                                 objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                                 objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
-                                                objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                                objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                                 objWriter.WriteLine()
                                             End If
                                         Else
@@ -896,25 +895,25 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
                                             objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
-                                            objWriter.WriteLine("特性 : " + ((HID And 1) + 1).ToString)
-                                            objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                            objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
+                                            objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                             objWriter.WriteLine()
                                         End If
                                     End If
                                 Else
                                     If Form1.AimTokusei.Checked = True Then
-                                        If Form1.Tokusei.Text = (HID And 1) + 1 Then
+                                        If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                             i2 = i2 + 1
                                             objWriter.WriteLine("候補" + i2.ToString())
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
-                                            objWriter.WriteLine("性格 : " + NatureName(UID, HID))
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                             objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
-                                            objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                            objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                             objWriter.WriteLine()
                                         End If
                                     Else
@@ -923,28 +922,28 @@ Public Class Codes
                                         objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                         objWriter.WriteLine("遺伝 : " + sep)
                                         objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                        objWriter.WriteLine("性格値 : 0x" + Hex(UID * 65536L + HID).ToString + " ※色違い")
-                                        objWriter.WriteLine("性格 : " + NatureName(UID, HID))
-                                        objWriter.WriteLine("特性 : " + ((HID And 1) + 1).ToString)
-                                        objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                        objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                        objWriter.WriteLine("性格 : " + NatureName(HID, UID))
+                                        objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
+                                        objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                         objWriter.WriteLine()
 
                                     End If
                                 End If
                             Else
                                 If Form1.Nature.Checked = True Then
-                                    If Form1.AimNature.Text = NatureName(UID, HID) Then
+                                    If Form1.AimNature.Text = NatureName(HID, UID) Then
                                         If Form1.AimTokusei.Checked = True Then
-                                            If Form1.Tokusei.Text = (HID And 1) + 1 Then
+                                            If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                                 i2 = i2 + 1
                                                 objWriter.WriteLine("候補" + i2.ToString())
                                                 objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                                 objWriter.WriteLine("遺伝 : " + sep)
                                                 objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                                objWriter.WriteLine("性格値 : " + "0x" + Hex(UID * 65536L + HID).ToString())
+                                                objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
                                                 objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                                 objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
-                                                objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                                objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                                 objWriter.WriteLine()
                                             End If
                                         Else
@@ -953,25 +952,25 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(UID * 65536L + HID).ToString())
+                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
                                             objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
-                                            objWriter.WriteLine("特性 : " + ((HID And 1) + 1).ToString)
-                                            objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                            objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
+                                            objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                             objWriter.WriteLine()
                                         End If
                                     End If
                                 Else
                                     If Form1.AimTokusei.Checked = True Then
-                                        If Form1.Tokusei.Text = (HID And 1) + 1 Then
+                                        If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                             i2 = i2 + 1
                                             objWriter.WriteLine("候補" + i2.ToString())
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(UID * 65536L + HID).ToString())
-                                            objWriter.WriteLine("性格 : " + NatureName(UID, HID))
+                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
+                                            objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                             objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
-                                            objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                            objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                             objWriter.WriteLine()
                                         End If
                                     Else
@@ -980,10 +979,10 @@ Public Class Codes
                                         objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                         objWriter.WriteLine("遺伝 : " + sep)
                                         objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                        objWriter.WriteLine("性格値 : " + "0x" + Hex(UID * 65536L + HID).ToString())
-                                        objWriter.WriteLine("性格 : " + NatureName(UID, HID))
-                                        objWriter.WriteLine("特性 : " + ((HID And 1) + 1).ToString)
-                                        objWriter.WriteLine("性別値 : " + (HID And &HFF).ToString())
+                                        objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
+                                        objWriter.WriteLine("性格 : " + NatureName(HID, UID))
+                                        objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
+                                        objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
                                         objWriter.WriteLine()
                                     End If
                                 End If
