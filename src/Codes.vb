@@ -41,7 +41,7 @@ Public Class Codes
         ' rnd is sign-extended when widened to Long, but the mask keeps only bits 16-31, so the
         ' result is always 0..65535. The division is exact, so Round only converts back. Example:
         ' 1103539936 (0x41C6AEE0) gives 16838.
-        GetH16bit = Math.Round(CDbl((rnd And &HFFFF0000L) / &H10000))
+        GetH16bit = Math.Round((rnd And &HFFFF0000L) / &H10000)
     End Function
 
 
@@ -478,27 +478,27 @@ Public Class Codes
                         If Form1.Shiny2.Checked = True Then
                             If GetIfShiny(CDec(Form1.TID3.Text), CDec(Form1.TID4.Text), HID, UID) = True Then
                                 i2 = i2 + 1
-                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
                             End If
                         Else
                             If GetIfShiny(CDec(Form1.TID3.Text), CDec(Form1.TID4.Text), HID, UID) = True Then
                                 i2 = i2 + 1
-                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S) + vbTab + "★")
                             Else
                                 i2 = i2 + 1
-                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
+                                objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値:" + "0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
                             End If
                         End If
                     Else
                         ' Without Nature2 only the upper half is known, so nature and shininess
                         ' are not computed.
                         i2 = i2 + 1
-                        objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(HID).ToString + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
+                        objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(HID) + vbTab & "遺伝:" & sep & vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
 
                     End If
                 Else
                     i2 = i2 + 1
-                    objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(HID).ToString + vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
+                    objWriter.WriteLine(k.ToString() + "F" + vbTab + "性格値上位16bit:" + "0x" + Hex(HID) + vbTab + "個体値:" + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
                 End If
 
             End If
@@ -559,22 +559,22 @@ Public Class Codes
                                     If Form1.Tokusei.Text = (UID And 1) + 1 Then
                                         ' The gender value is the low 8 bits of the lower half;
                                         ' the ability is its low bit plus one.
-                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                         sum = sum + 1
                                     End If
                                 Else
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             End If
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                 sum = sum + 1
                             End If
 
@@ -586,22 +586,22 @@ Public Class Codes
                             If Form1.AimNature.Text = NatureName(HID, UID) Then
                                 If Form1.AimTokusei.Checked = True Then
                                     If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                         sum = sum + 1
                                     End If
                                 Else
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             End If
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + NatureName(HID, UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString() + vbTab + "★")
                                 sum = sum + 1
                             End If
 
@@ -611,22 +611,22 @@ Public Class Codes
                             If Form1.AimNature.Text = NatureName(HID, UID) Then
                                 If Form1.AimTokusei.Checked = True Then
                                     If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
+                                        objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
                                         sum = sum + 1
                                     End If
                                 Else
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID).ToString + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値:0x" + Hex(HID * 65536L + UID) + vbTab + "性格:" + Form1.AimNature.Text + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
                                     sum = sum + 1
                                 End If
                             End If
                         Else
                             If Form1.AimTokusei.Checked = True Then
                                 If Form1.Tokusei.Text = (UID And 1) + 1 Then
-                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値下位16bit:0x" + Hex(UID).ToString + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
+                                    objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値下位16bit:0x" + Hex(UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
                                     sum = sum + 1
                                 End If
                             Else
-                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値下位16bit:0x" + Hex(UID).ToString + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
+                                objWriter.WriteLine(k.ToString() & "F" & vbTab & "生成判定値:" + G.ToString() + vbTab & "性格値下位16bit:0x" + Hex(UID) + vbTab + "特性:" + ((UID And 1) + 1).ToString() + vbTab + "性別値:" + (UID And &HFF).ToString())
                                 sum = sum + 1
                             End If
                         End If
@@ -824,7 +824,7 @@ Public Class Codes
                                                 objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                                 objWriter.WriteLine("遺伝 : " + sep)
                                                 objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                                objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                                objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                                 objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                                 objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
                                                 objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -836,7 +836,7 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                             objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                             objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
                                             objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -851,7 +851,7 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                             objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                             objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
                                             objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -863,7 +863,7 @@ Public Class Codes
                                         objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                         objWriter.WriteLine("遺伝 : " + sep)
                                         objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                        objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                        objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                         objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                         objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
                                         objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -883,7 +883,7 @@ Public Class Codes
                                                 objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                                 objWriter.WriteLine("遺伝 : " + sep)
                                                 objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                                objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                                objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                                 objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                                 objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
                                                 objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -895,7 +895,7 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                             objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                             objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
                                             objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -910,7 +910,7 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                            objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                             objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                             objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
                                             objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -922,7 +922,7 @@ Public Class Codes
                                         objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                         objWriter.WriteLine("遺伝 : " + sep)
                                         objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                        objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID).ToString + " ※色違い")
+                                        objWriter.WriteLine("性格値 : 0x" + Hex(HID * 65536L + UID) + " ※色違い")
                                         objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                         objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
                                         objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -940,7 +940,7 @@ Public Class Codes
                                                 objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                                 objWriter.WriteLine("遺伝 : " + sep)
                                                 objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                                objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
+                                                objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID))
                                                 objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                                 objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
                                                 objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -952,7 +952,7 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
+                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID))
                                             objWriter.WriteLine("性格 : " + Form1.AimNature.Text)
                                             objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
                                             objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -967,7 +967,7 @@ Public Class Codes
                                             objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                             objWriter.WriteLine("遺伝 : " + sep)
                                             objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
+                                            objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID))
                                             objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                             objWriter.WriteLine("特性 : " + Form1.Tokusei.Text)
                                             objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
@@ -979,7 +979,7 @@ Public Class Codes
                                         objWriter.WriteLine(k.ToString() + "F / " + k2.ToString() + "F")
                                         objWriter.WriteLine("遺伝 : " + sep)
                                         objWriter.WriteLine("個体値 : " + H.ToString() + "-" + A.ToString() + "-" + B.ToString() + "-" + C.ToString() + "-" + D.ToString() + "-" + S.ToString() + HidPow(H, A, B, C, D, S))
-                                        objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID).ToString())
+                                        objWriter.WriteLine("性格値 : " + "0x" + Hex(HID * 65536L + UID))
                                         objWriter.WriteLine("性格 : " + NatureName(HID, UID))
                                         objWriter.WriteLine("特性 : " + ((UID And 1) + 1).ToString)
                                         objWriter.WriteLine("性別値 : " + (UID And &HFF).ToString())
